@@ -39,6 +39,27 @@ Namespace DalnoZo.Radical.RCFEditor
             Return True
         End Function
 
+        Private Sub ExtractButton_Click(sender As Object, e As EventArgs) Handles ExtractButton.Click
+            If Archive Is Nothing OrElse FileTree.SelectedNode Is Nothing Then Return
+            Using Dialog As New FolderBrowserDialog With {.SelectedPath = My.Application.RCFEditorSettings("ExtractFolder")}
+                If Dialog.ShowDialog(Me) = DialogResult.OK Then
+                    My.Application.RCFEditorSettings("ExtractFolder") = Dialog.SelectedPath
+                    Extract(FileTree.SelectedNode, Dialog.SelectedPath)
+                End If
+            End Using
+        End Sub
+
+        Friend Sub Extract(Node As TreeNode, Folder As String)
+            If Node.Tag Is Nothing Then
+                For Each Child As TreeNode In Node.Nodes
+                    Extract(Child, Path.Combine(Folder, Node.Text))
+                Next
+            Else
+                Directory.CreateDirectory(Folder)
+                File.WriteAllBytes(Path.Combine(Folder, Node.Text), Archive.GetBytes(Node.Tag))
+            End If
+        End Sub
+
         Private Shared Function IconFor(Name As String) As String
             Select Case Path.GetExtension(Name).ToLowerInvariant()
                 Case ".bat" : Return "BAT16"
