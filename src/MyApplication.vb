@@ -12,12 +12,12 @@ Namespace My
     If Asm.Name.EndsWith(".resources", StringComparison.InvariantCulture) Then Return Nothing
     ' Resource names use underscores where assembly names have dots, so "DalnoZo.Radical" is looked
     ' up as "DalnoZo_Radical".
-    Dim AssemblyState As Byte() = Resources.ResourceManager.GetObject(Asm.Name.Replace(".", "_"))
-    If AssemblyState Is Nothing Then
+    Dim AssemblyBytes As Byte() = Resources.ResourceManager.GetObject(Asm.Name.Replace(".", "_"))
+    If AssemblyBytes Is Nothing Then
       Return Nothing 'This will cause the default behaviour (almost certainly a "file not found" exception)
     Else
       Try
-        Return System.Reflection.Assembly.Load(AssemblyState)
+        Return System.Reflection.Assembly.Load(AssemblyBytes)
       Catch
         Return Nothing
       End Try
